@@ -1,5 +1,10 @@
+Imports DevExpress.XtraReports.UI
 Partial Class RPrint4ValmeVio
     Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
 
 #Region " Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -1524,4 +1529,133 @@ Partial Class RPrint4ValmeVio
     End Sub
 
 #End Region
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
+    Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
+    Friend WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell4 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable1 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblHeader As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable5 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents tblDetails As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents cellBarCode As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellNewArticleCode As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellQty As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellMRP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable7 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow10 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell22 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellColor As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable9 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow13 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblStrBrandName As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable11 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow15 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents lblPoNo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable10 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow14 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell9 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable12 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow16 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell14 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable15 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow21 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell8 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable14 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow20 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell16 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCusCSTNo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable13 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow17 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell3 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCusTinNo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel14 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel13 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDAadd3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDAadd2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDAadd1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDAName As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDTIN As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDStrPhoneNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblCusName As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel17 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblBStrPhoneNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblBTIN As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel23 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblBAadd3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblBAadd2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblBAadd1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents cellTMRP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellDAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellGross As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellVATP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellVATAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable3 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow3 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrLabel30 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents cellNewUINNo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellOldUINNo As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellOldArticleCode As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellDesc As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellRefRcp As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable6 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow5 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell20 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellCusDLNumber As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblInvNo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDate As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTable16 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow7 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell23 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblBDLNumber As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTable8 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell21 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblDDLNumber As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblDeclaration As DevExpress.XtraReports.UI.XRRichText
+    Friend WithEvents XrLabel29 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrTableCell10 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblQty As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblTMRP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblDAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblGross As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblVAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents lblInvAmt As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell19 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents XrTable4 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow4 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents XrTableCell7 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell13 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell17 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell5 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell18 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell11 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell33 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell15 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell12 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell6 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell27 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell43 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell45 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrTableCell47 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents InValueCaption As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents ReferenceRCP As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents XrPageInfo1 As DevExpress.XtraReports.UI.XRPageInfo
 End Class
