@@ -394,11 +394,11 @@ Public Class ValmeVio
             ' calculating total
 
             For Each row As DataRow In data.Tables("Product").Rows
-                DiscountTot = DiscountTot + CDbl(row("PdiscountAmt"))
-                GrossTot = GrossTot + CDbl(row("GrossAmount"))
-                VATAmtTot = VATAmtTot + CDbl(row("TaxAmount"))
-                NetPayableTot = NetPayableTot + CDbl(row("TransactionAmount"))
-                MRPTot = MRPTot + CDbl(row("MRPTotal"))
+                DiscountTot = DiscountTot + Xml.XmlConvert.ToDouble(CStr(row("PdiscountAmt")))
+                GrossTot = GrossTot + Xml.XmlConvert.ToDouble(CStr(row("GrossAmount")))
+                VATAmtTot = VATAmtTot + Xml.XmlConvert.ToDouble(CStr(row("TaxAmount")))
+                NetPayableTot = NetPayableTot + Xml.XmlConvert.ToDouble(CStr(row("TransactionAmount")))
+                MRPTot = MRPTot + Xml.XmlConvert.ToDouble(CStr(row("MRPTotal")))
                 QtyTot = QtyTot + CInt(row("Quantity"))
             Next
             ' "FIXED" gives two decimals and no thousands separator. Example: 1234.5 becomes
