@@ -34,7 +34,7 @@ Public Class JobTests
         Assert.Contains("| Denim Jeans | Indigo | 2 |", Text)
         Assert.Contains("Total : | 5 | 5695.00 | 269.70 | 5425.30 | 436.80 | 5425.30 | " & vbLf, Text)
         ' The start program under a culture with a decimal comma: the same totals, in its own format.
-        Dim Start As New Diagnostics.ProcessStartInfo("mono", Path.Combine(WebRoot, "bin", "Example.exe") & " 1 WS 101 2026-12-01") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim Start As New Diagnostics.ProcessStartInfo("mono", """" & Path.Combine(WebRoot, "bin", "Example.exe") & """ 1 WS 101 2026-12-01") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Start.EnvironmentVariables("LC_ALL") = "de_DE.UTF-8"
         Using Program = Diagnostics.Process.Start(Start)
             Assert.Contains("Total : | 5 | 5695,00 | 269,70 | 5425,30 | 436,80 | 5425,30 | ", Program.StandardOutput.ReadToEnd())
