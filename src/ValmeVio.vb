@@ -156,7 +156,7 @@ Public Class ValmeVio
         Dim NetPayableTot As Double = 0
         Dim MRPTot As Double = 0
         Dim QtyTot As Integer = 0
-        Dim Exception2 As Integer = 0
+        Dim HasDeliveryAddress As Integer = 0
 
         ' ErrorCheck records the last stage reached and is appended to the error message as "
         ' ErrChk : n". Several stages share a number (4, 12, 14, 15), so a number points to a
@@ -316,10 +316,10 @@ Public Class ValmeVio
 
             ErrorCheck = 12
 
-            ' Exception2 becomes 1 only when a delivery address line exists. While it stays 0, the
-            ' contact address (CA) also fills the delivery labels.
+            ' HasDeliveryAddress becomes 1 only when a delivery address line exists. While it stays 0,
+            ' the contact address (CA) also fills the delivery labels.
             If CustomerXMLNode.Attributes("DAAddress1").Value <> "" Then
-                Exception2 = 1
+                HasDeliveryAddress = 1
                 ValmeVioReport.lblDAadd1.Text = CustomerXMLNode.Attributes("DAAddress1").Value
                 If CustomerXMLNode.Attributes("DAAddress2").Value <> "" Then
                     ValmeVioReport.lblDAadd2.Text = CustomerXMLNode.Attributes("DAAddress2").Value
@@ -343,18 +343,18 @@ Public Class ValmeVio
 
             If CustomerXMLNode.Attributes("CAAddress1").Value <> "" Then
                 ValmeVioReport.lblBAadd1.Text = CustomerXMLNode.Attributes("CAAddress1").Value
-                If Exception2 = 0 Then
+                If HasDeliveryAddress = 0 Then
                     ValmeVioReport.lblDAadd1.Text = CustomerXMLNode.Attributes("CAAddress1").Value
                 End If
 
                 If CustomerXMLNode.Attributes("CAAddress2").Value <> "" Then
-                    If Exception2 = 0 Then
+                    If HasDeliveryAddress = 0 Then
                         ValmeVioReport.lblDAadd2.Text = CustomerXMLNode.Attributes("CAAddress2").Value
                     End If
                     ValmeVioReport.lblBAadd2.Text = CustomerXMLNode.Attributes("CAAddress2").Value
                 End If
                 If CustomerXMLNode.Attributes("CAAddress3").Value <> "" Then
-                    If Exception2 = 0 Then
+                    If HasDeliveryAddress = 0 Then
                         ValmeVioReport.lblDAadd3.Text = CustomerXMLNode.Attributes("CAAddress3").Value
                     End If
                     ValmeVioReport.lblBAadd3.Text = CustomerXMLNode.Attributes("CAAddress3").Value
@@ -366,7 +366,7 @@ Public Class ValmeVio
                 End If
                 If CityStr.ToString() <> "" Then
                     ValmeVioReport.lblBAadd3.Text = ValmeVioReport.lblBAadd3.Text & "," & CityStr.ToString()
-                    If Exception2 = 0 Then
+                    If HasDeliveryAddress = 0 Then
                         ValmeVioReport.lblDAadd3.Text = ValmeVioReport.lblDAadd3.Text & "," & CityStr.ToString()
                     End If
                 End If
