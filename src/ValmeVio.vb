@@ -218,8 +218,6 @@ Public Class ValmeVio
             TransIDNo = CInt(BillHeaderXMLNode.Attributes("TransId").Value)
 
             ErrorCheck = 4
-
-            ErrorCheck = 4
             CustomerCode = BillHeaderXMLNode.Attributes("CustomerCode").Value
 
             ' A code of "" or "0" means no customer, so the blank customer below is used. In VB a
@@ -411,7 +409,6 @@ Public Class ValmeVio
             ValmeVioReport.lblDAmt.Text = Format(DiscountTot, "FIXED")
 
             ErrorCheck = 14
-            ErrorCheck = 14
             For Each row As DataRow In data.Tables("Product").Rows
                 row.BeginEdit()
                 ' Truncation happens after the totals and before binding, so the report shows at
@@ -445,8 +442,6 @@ Public Class ValmeVio
 
             ErrorCheck = 14
             data.Tables(0).Columns.Add("ReferencenumberAndSeries")
-
-            ErrorCheck = 15
 
             ErrorCheck = 15
 
