@@ -175,7 +175,6 @@ Public Class ValmeVio
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
             ParamTable.Add("SCode", Print_StoreCode)
-            Dim SeriesNum As String = Print_TransactionSeries & CStr(Print_TransactionNumber)
 
             CopyHeaderDetailsXml = GetBillCopyHeader4Print(Con, ParamTable, 2)
             CopyDetailsXml = GetBillCopyDetail4Print(Con, ParamTable, 2)
