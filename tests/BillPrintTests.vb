@@ -3,10 +3,10 @@ Imports Example
 Imports Xunit
 
 ''' <summary>
-''' One test a job of the print, each run as the example runs it: in an ASP.NET application domain on the
-''' example's web root, against the sample bills of db/sample.sql.
+''' The prints of the sample bills of db/sample.sql, each run as the example runs it: in an ASP.NET
+''' application domain on the example's web root.
 ''' </summary>
-Public Class JobTests
+Public Class BillPrintTests
 
     Private Shared ReadOnly WebRoot As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "example", "web"))
     Private Shared ReadOnly Host As BillHost = BillHost.Create(WebRoot)
